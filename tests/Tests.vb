@@ -1,0 +1,230 @@
+' Plain test runner: every Sub Test_… below runs in order through the program's own forms (the
+' loader that the start creates, with Config and FenetreAffichage), against the StatsServer stand-in
+' reached as the HTTP proxy. Timers are driven by calling their Tick handler. Message boxes are
+' answered by a timer that records their caption. Ends with "N passed, N failed".
+Imports System.Reflection
+Imports TheTurtle5
+Imports TheTurtle5.My
+
+Module Tests
+    Dim Loader As TheTurtleLoader
+    Dim Serveur As StatsServer
+    ReadOnly Port As Integer = 18080
+    ReadOnly Legendes As New List(Of String)
+    Dim ReponseAuxMessages As DialogResult = DialogResult.OK
+
+    <STAThread>
+    Sub Main()
+        ' Les clefs que tout utilisateur de Windows a : le registre de Mono commence vide.
+        Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run").Close()
+        Serveur = New StatsServer(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "comptes.txt"))
+        Serveur.Demarrer(Port)
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & Port)
+        Dim repondeur As New Timer With {.Interval = 100}
+        AddHandler repondeur.Tick, AddressOf RepondreAuxMessages
+        repondeur.Start()
+        Dim reussis As Integer = 0, rates As Integer = 0
+        For Each test As MethodInfo In GetType(Tests).GetMethods(BindingFlags.Public Or BindingFlags.Static)
+            If Not test.Name.StartsWith("Test_") Then Continue For
+            Legendes.Clear()
+            ReponseAuxMessages = DialogResult.OK
+            Try
+                test.Invoke(Nothing, Nothing)
+                reussis += 1
+                Console.WriteLine("PASS " & test.Name)
+            Catch ex As TargetInvocationException
+                rates += 1
+                Console.WriteLine("FAIL " & test.Name & ": " & ex.InnerException.ToString())
+            End Try
+        Next
+        If Loader IsNot Nothing Then Loader.IconeSystray.Dispose()
+        Console.WriteLine(reussis & " passed, " & rates & " failed")
+        Environment.Exit(If(rates = 0, 0, 1))
+    End Sub
+
+    Private Sub RepondreAuxMessages(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In System.Windows.Forms.Application.OpenForms
+            If f.Modal AndAlso f.GetType().Name.Contains("MessageBox") Then
+                Legendes.Add(f.Text)
+                f.DialogResult = ReponseAuxMessages
+                Exit For
+            End If
+        Next
+    End Sub
+
+    Private Sub Verifier(ByVal condition As Boolean, ByVal message As String)
+        If Not condition Then Throw New Exception(message)
+    End Sub
+
+    Private Function Champ(ByVal objet As Object, ByVal nom As String) As Object
+        Return objet.GetType().GetField(nom, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(objet)
+    End Function
+
+    Private Sub Fixer(ByVal objet As Object, ByVal nom As String, ByVal valeur As Object)
+        objet.GetType().GetField(nom, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).SetValue(objet, valeur)
+    End Sub
+
+    Private Function Appeler(ByVal objet As Object, ByVal nom As String, ParamArray args As Object()) As Object
+        Dim m As MethodInfo = objet.GetType().GetMethod(nom, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+        If args.Length = 0 AndAlso m.GetParameters().Length = 2 Then args = {Nothing, EventArgs.Empty}
+        Return m.Invoke(objet, args)
+    End Function
+
+    Private Sub Xdotool(ByVal arguments As String)
+        Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False}).WaitForExit()
+    End Sub
+
+    Private Function Recus(ByVal page As String) As Integer
+        Return Serveur.Recus.FindAll(Function(r) r.Contains(page)).Count
+    End Function
+
+    Private Sub Enregistrer(ByVal login As String, ByVal motDePasse As String)
+        MyProject.Forms.Config.Pseudonyme_valeur.Enabled = True
+        MyProject.Forms.Config.Pseudonyme_valeur.Text = login
+        MyProject.Forms.Config.MotDePasse_valeur.Text = motDePasse
+        Appeler(MyProject.Forms.Config, "Bouton_enregistrer_login_Click")
+    End Sub
+
+    ' 1. Start: first run shows the welcome message, then Configuration on its Compte tab.
+    Public Sub Test_01_Premier_demarrage()
+        MySettings.Default.PremièreExecution = "True"
+        Loader = MyProject.Forms.TheTurtleLoader
+        Loader.Show()
+        Verifier(Legendes.Contains("Bienvenue !"), "welcome message: " & String.Join("|", Legendes))
+        Verifier(MyProject.Forms.Config.Visible AndAlso MyProject.Forms.Config.TabControl1.SelectedIndex = 3, "Config on Compte")
+        Verifier(Not MySettings.Default.PremièreExecution, "first run flag cleared")
+    End Sub
+
+    ' 6. Account: a wrong password is refused, the right one stores a new key and imports the totals and teams.
+    Public Sub Test_02_Compte()
+        Enregistrer("tortue", "mauvais")
+        Verifier(Legendes.Contains("TheTurtle: Password Error") AndAlso MySettings.Default.Login = "", "wrong password")
+        Enregistrer("inconnu", "x")
+        Verifier(Legendes.Contains("TheTurtle: Nickname Error"), "wrong login")
+        Enregistrer("tortue", "carapace")
+        Verifier(MySettings.Default.Login = "tortue" AndAlso Cryptage.DeCrypterCle(MySettings.Default.Pwd) = "carapace", "login stored")
+        Verifier(Cryptage.DeCrypterCle(MySettings.Default.ClefCryptee) = Serveur.Comptes("tortue").Cle, "key stored")
+        Verifier(MySettings.Default.E_distance = 1500000 AndAlso Loader.Totalclics_EVER = 165 AndAlso MySettings.Default.Equipe = "Tortues", "totals imported")
+        Verifier(MyProject.Forms.Config.ListeDesTeams.Items.Count = 3, "teams listed")
+    End Sub
+
+    ' 6. Team change moves the account on the site; the same team is refused.
+    Public Sub Test_03_Changer_de_team()
+        ReponseAuxMessages = DialogResult.Yes
+        MyProject.Forms.Config.ListeDesTeams.Text = "Lievres (-1 membres-)"
+        Appeler(MyProject.Forms.Config, "ChangerTeam_Click")
+        Verifier(Serveur.Comptes("tortue").Equipe = "Lievres" AndAlso MySettings.Default.Equipe = "Lievres", "team changed")
+        Appeler(MyProject.Forms.Config, "ChangerTeam_Click")
+        Verifier(Legendes.Contains("Erreur"), "same team refused")
+    End Sub
+
+    ' 2. Counting: the device stand-in reads xdotool's input on the display.
+    Public Sub Test_04_Comptage()
+        Dim tick = Sub() Appeler(Loader, "TimerClavierSouris_Tick")
+        Xdotool("mousemove 100 100") : tick()
+        Xdotool("mousemove 400 500") : tick()
+        Verifier(Champ(Loader, "Distance") > 0, "distance")
+        For Each bouton In {1, 3, 2}
+            Xdotool("mousedown " & bouton) : tick()
+            Xdotool("mouseup " & bouton) : tick()
+        Next
+        Verifier(Champ(Loader, "TotalclicsGauche") = 1 AndAlso Champ(Loader, "TotalclicsDroit") = 1 AndAlso Champ(Loader, "TotalclicsSpecial") = 1, "clicks")
+        Xdotool("click 4") : tick()
+        Verifier(Champ(Loader, "TotalScrolls") >= 1, "scroll")
+        Xdotool("keydown a") : tick()
+        Xdotool("keyup a") : tick()
+        Verifier(Champ(Loader, "TotalTouches") >= 1, "key")
+        Dim uptime As Long = Champ(Loader, "Uptime")
+        Appeler(Loader, "TimerUptime_Tick")
+        Verifier(Champ(Loader, "Uptime") = uptime + 1, "uptime")
+        Verifier(Loader.IconeSystray.Text.Length > 0, "tooltip")
+    End Sub
+
+    ' 3. Display window: a right click cycles the four modes; a drag stores the place.
+    Public Sub Test_05_Fenetre_affichage()
+        Dim f = MyProject.Forms.FenetreAffichage
+        f.Show()
+        Loader.QuellesDonneesAfficher = 0
+        Dim droit As New MouseEventArgs(MouseButtons.Right, 1, 1, 1, 0)
+        For Each attendu In {1, 2, 3, 0}
+            Appeler(f, "Affichage_MouseDown", f, droit)
+            Verifier(Loader.QuellesDonneesAfficher = attendu, "mode " & attendu)
+        Next
+        Dim gauche As New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)
+        Appeler(f, "Affichage_MouseDown", f, gauche)
+        Cursor.Position = Cursor.Position + New Drawing.Size(30, 20)
+        Appeler(f, "Affichage_MouseMove", f, gauche)
+        Appeler(f, "Affichage_MouseUp", f, gauche)
+        Verifier(MySettings.Default.A_positionX = f.Left AndAlso MySettings.Default.A_positionY = f.Top, "place stored")
+    End Sub
+
+    ' 5. Send OK: the site's totals grow by the counts, a new key is kept, the counts go back to zero, a log line.
+    Public Sub Test_06_Envoi()
+        MySettings.Default.LOGS_activé = True
+        MySettings.Default.LOGS_chemin = IO.Path.GetTempPath()
+        Dim avant As Double = Serveur.Comptes("tortue").Totaux(0)
+        Dim distance As Long = Champ(Loader, "Distance")
+        Appeler(Loader, "Envoyer_Click")
+        Verifier(Serveur.Comptes("tortue").Totaux(0) = avant + distance, "site totals")
+        Verifier(Cryptage.DeCrypterCle(MySettings.Default.ClefCryptee) = Serveur.Comptes("tortue").Cle, "new key")
+        Verifier(Champ(Loader, "Distance") = 0 AndAlso MySettings.Default.E_distance = 1500000 + distance, "counts to zero, totals")
+        Verifier(IO.File.ReadAllText(IO.Path.Combine(MySettings.Default.LOGS_chemin, MySettings.Default.LOGS_nomfichier)).Contains("Envoyé le"), "log line")
+    End Sub
+
+    ' 5. Send errors: a wrong key asks, and OK fetches a new key; an unreachable site keeps the counts.
+    Public Sub Test_07_Envoi_erreurs()
+        Serveur.Comptes("tortue").Cle = "ZZZZZZ"
+        Fixer(Loader, "Distance", 500L)
+        Appeler(Loader, "Envoyer_Click")
+        Verifier(Legendes.Contains("TheTurtle: Computer or User changing"), "Errcle question")
+        Verifier(Cryptage.DeCrypterCle(MySettings.Default.ClefCryptee) = Serveur.Comptes("tortue").Cle, "new key after Errcle")
+        Fixer(Loader, "Distance", 500L)
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & (Port + 1))
+        Try
+            Appeler(Loader, "Envoyer_Click")
+        Finally
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & Port)
+        End Try
+        Verifier(Legendes.Contains("Erreur lors de l'envoi") AndAlso Champ(Loader, "Distance") = 500, "unreachable keeps counts")
+    End Sub
+
+    ' 8. Save file: EnregistreDonnees then RecupererDonnees brings the counts back (Cryptage round trip).
+    Public Sub Test_08_Sauvegarde()
+        Fixer(Loader, "Distance", 1234L)
+        Fixer(Loader, "TotalTouches", 56L)
+        Loader.EnregistreDonnees()
+        Fixer(Loader, "Distance", 0L)
+        Fixer(Loader, "TotalTouches", 0L)
+        Loader.RecupererDonnees()
+        Verifier(Champ(Loader, "Distance") = 1234 AndAlso Champ(Loader, "TotalTouches") = 56, "counts back")
+    End Sub
+
+    ' 9. Auto send every N km.
+    Public Sub Test_09_Envoi_auto_km()
+        Dim envois As Integer = Recus("EnvoiTEST")
+        MySettings.Default.EnvoiAuto_Kilometres = 1
+        Fixer(Loader, "Distance", 200000L)
+        Appeler(Loader, "TimerEnvoiAutoKm_Tick")
+        Verifier(Recus("EnvoiTEST") = envois + 1, "sent")
+    End Sub
+
+    ' 10. Launch at startup: the Run key gets and loses the program's value.
+    Public Sub Test_10_Lancer_au_demarrage()
+        Dim cle = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+        Loader.Lancer_au_demarrage(True)
+        Verifier(cle.GetValueNames().Length = 1, "value added")
+        Loader.Lancer_au_demarrage(False)
+        Verifier(cle.GetValueNames().Length = 0, "value removed")
+    End Sub
+
+    ' 12. Anti-cheat: a burst over the limits warns and, unanswered, reports to Triche.php.
+    Public Sub Test_11_Anti_triche()
+        Appeler(Loader, "TimerTricheDistance_Tick")
+        Fixer(Loader, "Distance", CLng(Champ(Loader, "Distance")) + 8000)
+        Appeler(Loader, "TimerTricheDistance_Tick")
+        Verifier(Legendes.Contains("Tricheur?"), "warning")
+        Fixer(Loader, "Reponse", 0)
+        Appeler(Loader, "TimerAffichageTriche_Tick")
+        Verifier(Recus("Triche.php") = 1, "reported")
+    End Sub
+End Module
