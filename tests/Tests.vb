@@ -92,7 +92,7 @@ Module Tests
         Loader.Show()
         Verifier(Legendes.Contains("Bienvenue !"), "welcome message: " & String.Join("|", Legendes))
         Verifier(MyProject.Forms.Config.Visible AndAlso MyProject.Forms.Config.TabControl1.SelectedIndex = 3, "Config on Compte")
-        Verifier(Not MySettings.Default.PremièreExecution, "first run flag cleared")
+        Verifier(MySettings.Default.PremièreExecution = "False", "first run flag cleared")
     End Sub
 
     ' 6. Account: a wrong password is refused, the right one stores a new key and imports the totals and teams.
@@ -129,7 +129,8 @@ Module Tests
             Xdotool("mouseup " & bouton) : tick()
         Next
         Verifier(Champ(Loader, "TotalclicsGauche") = 1 AndAlso Champ(Loader, "TotalclicsDroit") = 1 AndAlso Champ(Loader, "TotalclicsSpecial") = 1, "clicks")
-        Xdotool("click 4") : tick()
+        Xdotool("mousedown 4") : tick()
+        Xdotool("mouseup 4") : tick()
         Verifier(Champ(Loader, "TotalScrolls") >= 1, "scroll")
         Xdotool("keydown a") : tick()
         Xdotool("keyup a") : tick()
@@ -210,11 +211,11 @@ Module Tests
 
     ' 10. Launch at startup: the Run key gets and loses the program's value.
     Public Sub Test_10_Lancer_au_demarrage()
-        Dim cle = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+        Dim valeurs = Function() Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\\Microsoft\\Windows\\CurrentVersion\\Run").GetValueNames().Length
         Loader.Lancer_au_demarrage(True)
-        Verifier(cle.GetValueNames().Length = 1, "value added")
+        Verifier(valeurs() = 1, "value added")
         Loader.Lancer_au_demarrage(False)
-        Verifier(cle.GetValueNames().Length = 0, "value removed")
+        Verifier(valeurs() = 0, "value removed")
     End Sub
 
     ' 12. Anti-cheat: a burst over the limits warns and, unanswered, reports to Triche.php.
