@@ -705,6 +705,7 @@ Public Class TheTurtleLoader
     Private Sub Fermer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Fermer.Click
         Mouse.Unacquire()
         Keyboard.Unacquire()
+        Me.Enabled = True 'Mono ignore la fermeture d'une fenêtre désactivée
         Me.Close()
     End Sub
 

@@ -228,4 +228,23 @@ Module Tests
         Appeler(Loader, "TimerAffichageTriche_Tick")
         Verifier(Recus("Triche.php") = 1, "reported")
     End Sub
+    ' 4. Site Internet hands the web site to the opener (xdg-open, then BROWSER).
+    Public Sub Test_12_Site_Internet()
+        Dim ouverts As String = IO.Path.GetTempFileName(), script As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""$1"" > " & ouverts & vbLf)
+        Process.Start("chmod", "+x " & script).WaitForExit()
+        Environment.SetEnvironmentVariable("BROWSER", script)
+        Appeler(Loader, "SiteInternet_Click")
+        Threading.Thread.Sleep(2000)
+        Verifier(IO.File.ReadAllText(ouverts).Trim() = Loader.Website, "opened: " & IO.File.ReadAllText(ouverts))
+    End Sub
+
+    ' 4. Fermer saves the counts and closes the program's main form.
+    Public Sub Test_13_Fermer()
+        Fixer(Loader, "Distance", 4321L)
+        Appeler(Loader, "Fermer_Click")
+        Fixer(Loader, "Distance", 0L)
+        Loader.RecupererDonnees()
+        Verifier(Loader.IsDisposed AndAlso Champ(Loader, "Distance") = 4321, "saved and closed")
+    End Sub
 End Module
