@@ -347,7 +347,7 @@ Partial Public Class Config
 
                 For i = lines.Length - 1 - Startrow To lines.Length - 1
                     If i >= 0 Then
-                        TextareaLogs.Text &= lines(i) & vbCr
+                        TextareaLogs.Text &= lines(i) & Ligne
                     End If
                 Next
 

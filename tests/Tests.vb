@@ -228,8 +228,39 @@ Module Tests
         Appeler(Loader, "TimerAffichageTriche_Tick")
         Verifier(Recus("Triche.php") = 1, "reported")
     End Sub
+
+    ' 7. Logs tab: the last lines one per line, Voir les logs hands the file's path to xdg-open, Vider empties it.
+    Public Sub Test_12_Logs()
+        Dim config = MyProject.Forms.Config
+        config.MAJtextareaLogs()
+        Verifier(config.TextareaLogs.Lines.Length > 3 AndAlso config.TextareaLogs.Lines(3).StartsWith("Envoyé le"), "last lines: " & config.TextareaLogs.Text)
+        Dim dossier As String = IO.Directory.CreateDirectory(IO.Path.GetTempFileName() & ".d").FullName, ouverts As String = dossier & "/ouverts"
+        IO.File.WriteAllText(dossier & "/xdg-open", "#!/bin/sh" & vbLf & "echo ""$1"" > " & ouverts & vbLf)
+        Process.Start("chmod", "+x " & dossier & "/xdg-open").WaitForExit()
+        Dim chemin As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", dossier & ":" & chemin)
+        Appeler(config, "Bouton_voir_les_logs_Click")
+        Threading.Thread.Sleep(1000)
+        Environment.SetEnvironmentVariable("PATH", chemin)
+        Verifier(IO.File.ReadAllText(ouverts).Trim() = IO.Path.GetTempPath() & "/" & MySettings.Default.LOGS_nomfichier, "opened: " & IO.File.ReadAllText(ouverts))
+        ReponseAuxMessages = DialogResult.Yes
+        Appeler(config, "Bouton_vider_les_logs_Click")
+        Verifier(Legendes.Contains("Opération réussie") AndAlso config.TextareaLogs.Text.Trim().Length <= 1, "emptied")
+    End Sub
+
+    ' 11. Données tab: the figures to send and the totals; Sauvegarder et fermer saves the settings and closes.
+    Public Sub Test_13_Donnees()
+        Dim config = MyProject.Forms.Config
+        Fixer(Loader, "TotalTouches", 7L)
+        Appeler(config, "TimerMAJDonnees_Tick")
+        Verifier(config.Touches_AE.Text.Trim() = "7" AndAlso config.Touches_T.Text.Replace(" ", "") = CStr(MySettings.Default.E_touches + 7), "figures: " & config.Touches_T.Text)
+        MySettings.Default.A_positionX = 417
+        Appeler(config, "Button1_Click")
+        Verifier(config.IsDisposed AndAlso IO.File.ReadAllText(IO.Directory.GetFiles(Environment.GetEnvironmentVariable("HOME"), "user.config", IO.SearchOption.AllDirectories)(0)).Contains("<value>417</value>"), "saved and closed")
+    End Sub
+
     ' 4. Site Internet hands the web site to the opener (xdg-open, then BROWSER).
-    Public Sub Test_12_Site_Internet()
+    Public Sub Test_14_Site_Internet()
         Dim ouverts As String = IO.Path.GetTempFileName(), script As String = IO.Path.GetTempFileName()
         IO.File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""$1"" > " & ouverts & vbLf)
         Process.Start("chmod", "+x " & script).WaitForExit()
@@ -240,7 +271,7 @@ Module Tests
     End Sub
 
     ' 4. Fermer saves the counts and closes the program's main form.
-    Public Sub Test_13_Fermer()
+    Public Sub Test_15_Fermer()
         Fixer(Loader, "Distance", 4321L)
         Appeler(Loader, "Fermer_Click")
         Fixer(Loader, "Distance", 0L)
