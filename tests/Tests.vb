@@ -172,7 +172,7 @@ Module Tests
         Verifier(IO.File.ReadAllText(IO.Path.Combine(MySettings.Default.LOGS_chemin, MySettings.Default.LOGS_nomfichier)).Contains("Envoyé le"), "log line")
     End Sub
 
-    ' 5. Send errors: a wrong key asks, and OK fetches a new key; an unreachable site keeps the counts.
+    ' 5. Send errors: a wrong key asks, and OK fetches a new key; an unreachable site or a new version keeps the counts.
     Public Sub Test_07_Envoi_erreurs()
         Serveur.Comptes("tortue").Cle = "ZZZZZZ"
         Fixer(Loader, "Distance", 500L)
@@ -187,6 +187,11 @@ Module Tests
             Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & Port)
         End Try
         Verifier(Legendes.Contains("Erreur lors de l'envoi") AndAlso Champ(Loader, "Distance") = 500, "unreachable keeps counts")
+        Serveur.VersionCourante = "38"
+        ReponseAuxMessages = DialogResult.Cancel
+        Appeler(Loader, "Envoyer_Click")
+        Serveur.VersionCourante = "37"
+        Verifier(Legendes.FindAll(Function(l) l = "Erreur lors de l'envoi").Count = 2 AndAlso Champ(Loader, "Distance") = 500, "Errversion keeps counts")
     End Sub
 
     ' 8. Save file: EnregistreDonnees then RecupererDonnees brings the counts back (Cryptage round trip).

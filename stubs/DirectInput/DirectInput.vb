@@ -3,7 +3,6 @@
 ' display through libX11 (XQueryPointer, XQueryKeymap), so that a user's mouse and keyboard, or
 ' xdotool under Xvfb, drive the counters.
 Imports System.Runtime.InteropServices
-Imports System.Windows.Forms
 
 Namespace Microsoft.DirectX.DirectInput
 

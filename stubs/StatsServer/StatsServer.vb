@@ -4,13 +4,11 @@
 ' is reached as the HTTP proxy (http_proxy=http://127.0.0.1:PORT): it answers each request by its
 ' host and path. Accounts and teams are loaded from comptes.txt and kept in memory; every request
 ' is recorded (printed, and kept in Recus). Keys and data are (de)coded with the program's Cryptage.
-Imports System.Collections.Generic
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Text
 Imports System.Threading
-Imports Microsoft.VisualBasic
 Imports TheTurtle5
 
 Public Class Compte
@@ -23,6 +21,8 @@ Public Class StatsServer
     Public ReadOnly Comptes As New Dictionary(Of String, Compte)
     Public ReadOnly Equipes As New List(Of String)
     Public ReadOnly Recus As New List(Of String)
+    ''' <summary>The version that EnvoiTEST.php takes; a newer one published makes the program's Errversion.</summary>
+    Public VersionCourante As String = "37"
     Private ReadOnly Hasard As New Random
     Private Ecouteur As TcpListener
 
@@ -129,7 +129,7 @@ Public Class StatsServer
     End Function
 
     Private Function Envoi(ByVal f As String()) As String
-        If f.Length <> 28 OrElse f(0) <> "37" Then Return "Errversion"
+        If f.Length <> 28 OrElse f(0) <> VersionCourante Then Return "Errversion"
         Dim erreur As String = ""
         Dim c As Compte = Identifier(f.Skip(1).ToArray(), "Errlogin", "Errpwd", erreur)
         If c Is Nothing Then Return erreur
