@@ -205,13 +205,17 @@ Module Tests
         Verifier(Champ(Loader, "Distance") = 1234 AndAlso Champ(Loader, "TotalTouches") = 56, "counts back")
     End Sub
 
-    ' 9. Auto send every N km.
-    Public Sub Test_09_Envoi_auto_km()
+    ' 9. Auto send every N km, and once in the chosen hour.
+    Public Sub Test_09_Envoi_auto()
         Dim envois As Integer = Recus("EnvoiTEST")
         MySettings.Default.EnvoiAuto_Kilometres = 1
         Fixer(Loader, "Distance", 200000L)
         Appeler(Loader, "TimerEnvoiAutoKm_Tick")
         Verifier(Recus("EnvoiTEST") = envois + 1, "sent")
+        MySettings.Default.EnvoiAuto_Heures = Now.Hour
+        Appeler(Loader, "TimerEnvoiAutoHeure_Tick")
+        Appeler(Loader, "TimerEnvoiAutoHeure_Tick")
+        Verifier(Recus("EnvoiTEST") = envois + 2, "sent once in the hour")
     End Sub
 
     ' 10. Launch at startup: the Run key gets and loses the program's value.
