@@ -218,6 +218,7 @@ Public Class TheTurtleLoader
         My.Settings.Save()
         EnregistreDonnees()
         EcrireDansLesLogs("Enregistrement des données temporaires effectué lors de la fermeture de l'application")
+        IconeSystray.Dispose() 'Mono ne l'ajoute pas à components : sinon son finaliseur bloque la sortie
     End Sub
 
     Private Sub RemplirTableauDesIcones()

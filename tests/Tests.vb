@@ -279,12 +279,16 @@ Module Tests
         Verifier(IO.File.ReadAllText(ouverts).Trim() = Loader.Website, "opened: " & IO.File.ReadAllText(ouverts))
     End Sub
 
-    ' 4. Fermer saves the counts and closes the program's main form.
+    ' 4. Fermer saves the counts and closes the program's main form with its tray icon (which Mono's
+    ' NotifyIcon leaves out of components: undisposed, its finaliser holds the exit for 40 s).
     Public Sub Test_15_Fermer()
+        Dim iconeLiberee As Boolean = False
+        AddHandler Loader.IconeSystray.Disposed, Sub() iconeLiberee = True
         Fixer(Loader, "Distance", 4321L)
         Appeler(Loader, "Fermer_Click")
         Fixer(Loader, "Distance", 0L)
         Loader.RecupererDonnees()
         Verifier(Loader.IsDisposed AndAlso Champ(Loader, "Distance") = 4321, "saved and closed")
+        Verifier(iconeLiberee, "tray icon disposed")
     End Sub
 End Module
