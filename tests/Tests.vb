@@ -236,6 +236,18 @@ Module Tests
         Fixer(Loader, "Reponse", 0)
         Appeler(Loader, "TimerAffichageTriche_Tick")
         Verifier(Recus("Triche.php") = 1, "reported")
+        ' A mouse that never stops within the hour: warned and reported the same way.
+        Legendes.Clear()
+        Fixer(Loader, "PremiereFoisDansTimerTricheNonStop", True)
+        For i As Integer = 1 To 3
+            Fixer(Loader, "Distance", CLng(Champ(Loader, "Distance")) + 10)
+            Appeler(Loader, "TimerTricheNonStop_Tick")
+        Next
+        Appeler(Loader, "TimerAffichageTricheNonStop_Tick")
+        Verifier(Legendes.Contains("Tricheur?"), "non-stop warning")
+        Fixer(Loader, "NonStopReponse", 0)
+        Appeler(Loader, "TimerEnvoiTricheNonStop_Tick")
+        Verifier(Recus("Triche.php") = 2, "non-stop reported")
     End Sub
 
     ' 7. Logs tab: the last lines one per line, Voir les logs hands the file's path to xdg-open, Vider empties it.
