@@ -153,6 +153,7 @@ Partial Public Class Config
 
     Private Sub Remplir_List_Teams()
         Dim Page As String = ""
+        ListeDesTeams.Items.Clear()
         Dim adr As String = "http://stats.example/Teams.php"
         Page = Recupere_Teams(adr)
         Importer_teams(Page)
@@ -161,10 +162,11 @@ Partial Public Class Config
         Dim fichierLu As String = ""
         Try
             Dim TheTurtlewr As System.Net.WebRequest = System.Net.WebRequest.Create(url)
-            Dim TheTurtlewresp As System.Net.WebResponse = TheTurtlewr.GetResponse()
-            Dim lecteur As Object = New System.IO.StreamReader(TheTurtlewresp.GetResponseStream())
-            fichierLu = lecteur.ReadToEnd().ToString
-            lecteur.Close()
+            Using TheTurtlewresp As System.Net.WebResponse = TheTurtlewr.GetResponse()
+                Dim lecteur As Object = New System.IO.StreamReader(TheTurtlewresp.GetResponseStream())
+                fichierLu = lecteur.ReadToEnd().ToString
+                lecteur.Close()
+            End Using
         Catch ex As Exception
             Return "e1"
         End Try
@@ -183,10 +185,11 @@ Partial Public Class Config
         Dim fichierLu As String = ""
         Try
             Dim TheTurtlewr As System.Net.WebRequest = System.Net.WebRequest.Create(url)
-            Dim TheTurtlewresp As System.Net.WebResponse = TheTurtlewr.GetResponse()
-            Dim lecteur As Object = New System.IO.StreamReader(TheTurtlewresp.GetResponseStream())
-            fichierLu = lecteur.ReadToEnd().ToString
-            lecteur.Close()
+            Using TheTurtlewresp As System.Net.WebResponse = TheTurtlewr.GetResponse()
+                Dim lecteur As Object = New System.IO.StreamReader(TheTurtlewresp.GetResponseStream())
+                fichierLu = lecteur.ReadToEnd().ToString
+                lecteur.Close()
+            End Using
         Catch ex As Exception
             Return "e1"
         End Try
@@ -213,7 +216,7 @@ Partial Public Class Config
         Return Split(donnees, ";;;;")
     End Function
     Private Sub Importer_teams(ByVal donnees As String)
-        If donnees = "" Then Exit Sub
+        If donnees = "" Or donnees = "e1" Then Exit Sub
         Dim i As Integer
         Dim Lesdonnees As String() = Decouper_les_teams(donnees)
 
@@ -269,7 +272,7 @@ Partial Public Class Config
             End If
 
         Catch ex As Exception
-
+            MsgBox("Erreur lors de l'enregistrement des identifiants.", MsgBoxStyle.Exclamation, "Erreur !")
         End Try
         My.Settings.Save()
 
@@ -312,19 +315,30 @@ Partial Public Class Config
         Dim req As System.Net.WebRequest
         Dim resp As System.Net.WebResponse
         Dim lecteur As Object
+        Dim reponse As String = ""
         ListeDesTeams.Enabled = False
         If MsgBox("Voulez-vous vraiment changer d'équipe?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Question") = MsgBoxResult.Yes Then
             Dim TmpString() As String = Split(ListeDesTeams.Text, " (-")
             If My.Settings.Equipe = TmpString(0) Then
                 MsgBox("Vous devez choisir une équipe différente de la votre", MsgBoxStyle.Exclamation, "Erreur")
             Else
-                adr = "http://stats.example/ChangementEquipe.php?" & "Pseudo=" & My.Settings.Login & "&" & "Equipe=" & TmpString(0)
-                req = System.Net.WebRequest.Create(adr)
-                resp = req.GetResponse()
-                lecteur = New System.IO.StreamReader(resp.GetResponseStream())
-                lecteur.Close()
-                MsgBox("Changement effectué", MsgBoxStyle.Information, "Opération réussie")
-                My.Settings.Equipe = TmpString(0)
+                adr = "http://stats.example/ChangementEquipe.php?" & "Pseudo=" & Uri.EscapeDataString(My.Settings.Login) & "&" & "Equipe=" & Uri.EscapeDataString(TmpString(0))
+                Try
+                    req = System.Net.WebRequest.Create(adr)
+                    resp = req.GetResponse()
+                    Using resp
+                        lecteur = New System.IO.StreamReader(resp.GetResponseStream())
+                        reponse = lecteur.ReadToEnd()
+                        lecteur.Close()
+                    End Using
+                Catch ex As Exception
+                End Try
+                If Mid(reponse, 1, 2) = "OK" Then
+                    MsgBox("Changement effectué", MsgBoxStyle.Information, "Opération réussie")
+                    My.Settings.Equipe = TmpString(0)
+                Else
+                    MsgBox("Le changement d'équipe a échoué.", MsgBoxStyle.Exclamation, "Erreur !")
+                End If
             End If
         End If
         ListeDesTeams.Enabled = True
@@ -338,7 +352,7 @@ Partial Public Class Config
                 Dim contenuFichier As String = ""
                 contenuFichier = My.Computer.FileSystem.ReadAllText(My.Settings.LOGS_chemin & "\" & My.Settings.LOGS_nomfichier, Encodage)
 
-                Dim lines As String() = contenuFichier.Split(CChar(Environment.NewLine))
+                Dim lines As String() = contenuFichier.Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
                 Dim Startrow As Integer
                 Dim i As Integer
 

@@ -35,8 +35,8 @@ Class Souris
 
     ''' <summary>
     ''' The caller supplies the position here, but the raw X and Y still come from recup. Two
-    ''' readings with equal raw values therefore count as unchanged, even if the supplied positions
-    ''' differ.
+    ''' readings with equal raw values and wheel therefore count as unchanged, even if the supplied
+    ''' positions differ.
     ''' </summary>
     Public Sub New(ByVal positionX As Integer, ByVal positionY As Integer, ByVal recup As MouseState)
         PosX = positionX
@@ -74,9 +74,9 @@ Class Souris
     End Function
 
     Public Function Changement(ByVal prev As Souris) As Boolean
-        ' And binds tighter than Or, so this reads as prev.isNull Or (raw X equal And raw Y
-        ' equal).
-        If prev.isNull Or PosXMouseState = prev.PosXMouseState And PosYMouseState = prev.PosYMouseState Then Return False
+        ' And binds tighter than Or, so this reads as prev.isNull Or (raw X, raw Y and wheel
+        ' equal): a wheel turn with the mouse still is a change too.
+        If prev.isNull Or PosXMouseState = prev.PosXMouseState And PosYMouseState = prev.PosYMouseState And PosScroll = prev.PosScroll Then Return False
         If prev.PosX <> PosX Or prev.PosY <> PosY Or prev.PosScroll <> PosScroll Then Return True
         Return False
     End Function

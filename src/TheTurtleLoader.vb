@@ -581,7 +581,7 @@ Public Class TheTurtleLoader
 
     Private Sub TimerEnvoiAutoKm_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerEnvoiAutoKm.Tick
         'Ici, on compare le rapport de la division de la distance et du nombre de km. et la valeur d'envoi auto.
-        Dim CentainesDeMetresEnCours As Byte = Math.Truncate(Distance / 100000)
+        Dim CentainesDeMetresEnCours As Long = Math.Truncate(Distance / 100000)
         If CentainesDeMetresEnCours Mod My.Settings.EnvoiAuto_Kilometres = 0 And
         CentainesDeMetresEnCours <> 0 And
         CentainesDeMetresEnCours <> DernierEnvoiAutoKm Then
@@ -1207,7 +1207,7 @@ FinEnvoi:
             Catch ex As Exception
                 Throw
             Finally
-                If Not fs.Equals(Nothing) Then
+                If fs IsNot Nothing Then
                     fs.Close()
                 Else
                     Throw New System.IO.FileNotFoundException("Fichier non trouvé.", file)
@@ -1232,6 +1232,7 @@ FinEnvoi:
             My.Settings.LancerAuDemarrage = True
         Else
             Registre.DeleteValue(Nom, False)
+            Registre.Close()
             My.Settings.LancerAuDemarrage = False
         End If
 

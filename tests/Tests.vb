@@ -74,6 +74,15 @@ Module Tests
         Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False}).WaitForExit()
     End Sub
 
+    Private Sub HorsLigne(ByVal action As Action)
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & (Port + 1))
+        Try
+            action()
+        Finally
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & Port)
+        End Try
+    End Sub
+
     Private Function Recus(ByVal page As String) As Integer
         Return Serveur.Recus.FindAll(Function(r) r.Contains(page)).Count
     End Function
@@ -116,6 +125,13 @@ Module Tests
         Verifier(Serveur.Comptes("tortue").Equipe = "Lievres" AndAlso MySettings.Default.Equipe = "Lievres", "team changed")
         Appeler(MyProject.Forms.Config, "ChangerTeam_Click")
         Verifier(Legendes.Contains("Erreur"), "same team refused")
+        ' A team the site refuses, or a site out of reach: an error, the team kept, the list enabled again.
+        MyProject.Forms.Config.ListeDesTeams.Text = "Inconnus (-0 membres-)"
+        Appeler(MyProject.Forms.Config, "ChangerTeam_Click")
+        Verifier(Legendes.Contains("Erreur !") AndAlso MySettings.Default.Equipe = "Lievres", "refused by the site")
+        MyProject.Forms.Config.ListeDesTeams.Text = "Escargots (-0 membres-)"
+        HorsLigne(Sub() Appeler(MyProject.Forms.Config, "ChangerTeam_Click"))
+        Verifier(MySettings.Default.Equipe = "Lievres" AndAlso MyProject.Forms.Config.ListeDesTeams.Enabled, "site out of reach")
     End Sub
 
     ' 2. Counting: the device stand-in reads xdotool's input on the display.
@@ -132,6 +148,10 @@ Module Tests
         Xdotool("mousedown 4") : tick()
         Xdotool("mouseup 4") : tick()
         Verifier(Champ(Loader, "TotalScrolls") >= 1, "scroll")
+        ' A wheel turn with the mouse still is a change of the mouse.
+        Dim immobile As New Microsoft.DirectX.DirectInput.MouseState With {.X = 10, .Y = 10}
+        Dim molette As New Microsoft.DirectX.DirectInput.MouseState With {.X = 10, .Y = 10, .Z = 120}
+        Verifier(New Souris(10, 10, molette).Changement(New Souris(10, 10, immobile)), "wheel turn")
         Xdotool("keydown a") : tick()
         Xdotool("keyup a") : tick()
         Verifier(Champ(Loader, "TotalTouches") >= 1, "key")
@@ -180,12 +200,7 @@ Module Tests
         Verifier(Legendes.Contains("TheTurtle: Computer or User changing"), "Errcle question")
         Verifier(Cryptage.DeCrypterCle(MySettings.Default.ClefCryptee) = Serveur.Comptes("tortue").Cle, "new key after Errcle")
         Fixer(Loader, "Distance", 500L)
-        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & (Port + 1))
-        Try
-            Appeler(Loader, "Envoyer_Click")
-        Finally
-            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & Port)
-        End Try
+        HorsLigne(Sub() Appeler(Loader, "Envoyer_Click"))
         Verifier(Legendes.Contains("Erreur lors de l'envoi") AndAlso Champ(Loader, "Distance") = 500, "unreachable keeps counts")
         Serveur.VersionCourante = "38"
         ReponseAuxMessages = DialogResult.Cancel
@@ -250,11 +265,11 @@ Module Tests
         Verifier(Recus("Triche.php") = 2, "non-stop reported")
     End Sub
 
-    ' 7. Logs tab: the last lines one per line, Voir les logs hands the file's path to xdg-open, Vider empties it.
+    ' 7. Logs tab: the last five lines one per line, Voir les logs hands the file's path to xdg-open, Vider empties it.
     Public Sub Test_12_Logs()
         Dim config = MyProject.Forms.Config
         config.MAJtextareaLogs()
-        Verifier(config.TextareaLogs.Lines.Length > 3 AndAlso config.TextareaLogs.Lines(3).StartsWith("Envoyé le"), "last lines: " & config.TextareaLogs.Text)
+        Verifier(config.TextareaLogs.Lines.Length > 3 AndAlso config.TextareaLogs.Lines(4).StartsWith("Envoyé le"), "last lines: " & config.TextareaLogs.Text)
         Dim dossier As String = IO.Directory.CreateDirectory(IO.Path.GetTempFileName() & ".d").FullName, ouverts As String = dossier & "/ouverts"
         IO.File.WriteAllText(dossier & "/xdg-open", "#!/bin/sh" & vbLf & "echo ""$1"" > " & ouverts & vbLf)
         Process.Start("chmod", "+x " & dossier & "/xdg-open").WaitForExit()
