@@ -107,30 +107,30 @@ Partial Public Class Config
 
         Try
 
-            Dim pheDeVariablePourNePasAvoirDeProbleme As String = ""
-            Dim ourou As String = Pseudonyme_valeur.Text.ToString
-            Dim mdp As String = MotDePasse_valeur.Text.ToString
+            Dim reponse As String = ""
+            Dim login As String = Pseudonyme_valeur.Text
+            Dim mdp As String = MotDePasse_valeur.Text
 
-            If ourou = "" Or mdp = "" Then
+            If login = "" Or mdp = "" Then
                 MsgBox("Veuillez entrer votre login et votre mot de passe.", MsgBoxStyle.Information, "Erreur !")
                 Exit Sub
             End If
 
-            Dim lurl As String = "http://stats.example/CheckData.php?Id=" & Cryptage.Net_Crypte(ourou & "'" & mdp)
+            Dim lurl As String = "http://stats.example/CheckData.php?Id=" & Cryptage.Net_Crypte(login & "'" & mdp)
 
-            pheDeVariablePourNePasAvoirDeProbleme = Recupere_Donnees(lurl)
-            If pheDeVariablePourNePasAvoirDeProbleme.StartsWith("e") Then
-                If pheDeVariablePourNePasAvoirDeProbleme = "e1" Or pheDeVariablePourNePasAvoirDeProbleme = "e3" Then
+            reponse = Recupere_Donnees(lurl)
+            If reponse.StartsWith("e") Then
+                If reponse = "e1" Or reponse = "e3" Then
                     TheTurtleLoader.EcrireDansLesLogs("Site injoignable")
                     MsgBox("Impossible d'accéder au serveur.", MsgBoxStyle.Exclamation, "Erreur !")
                     Exit Sub
-                ElseIf pheDeVariablePourNePasAvoirDeProbleme = "e2" Then
+                ElseIf reponse = "e2" Then
                     MsgBox("Le login ou le mot de passe n'est pas correct.", MsgBoxStyle.Exclamation, "Erreur !")
                     Exit Sub
                 End If
             End If
 
-            Importer_donnees(pheDeVariablePourNePasAvoirDeProbleme)
+            Importer_donnees(reponse)
             MsgBox("Opération effectuée avec succès.", MsgBoxStyle.Information, "Récupération des données")
 
             Pseudonyme_valeur.Enabled = False
@@ -152,19 +152,16 @@ Partial Public Class Config
     End Sub
 
     Private Sub Remplir_List_Teams()
-        Dim Page As String = ""
         ListeDesTeams.Items.Clear()
-        Dim adr As String = "http://stats.example/Teams.php"
-        Page = Recupere_Teams(adr)
-        Importer_teams(Page)
+        Importer_teams(Recupere_Teams("http://stats.example/Teams.php"))
     End Sub
     Private Function Recupere_Teams(ByVal url As String) As String
         Dim fichierLu As String = ""
         Try
-            Dim TheTurtlewr As System.Net.WebRequest = System.Net.WebRequest.Create(url)
-            Using TheTurtlewresp As System.Net.WebResponse = TheTurtlewr.GetResponse()
-                Dim lecteur As Object = New System.IO.StreamReader(TheTurtlewresp.GetResponseStream())
-                fichierLu = lecteur.ReadToEnd().ToString
+            Dim requete As System.Net.WebRequest = System.Net.WebRequest.Create(url)
+            Using reponse As System.Net.WebResponse = requete.GetResponse()
+                Dim lecteur As New System.IO.StreamReader(reponse.GetResponseStream())
+                fichierLu = lecteur.ReadToEnd()
                 lecteur.Close()
             End Using
         Catch ex As Exception
@@ -174,7 +171,7 @@ Partial Public Class Config
     End Function
     Private Function Recupere_Donnees(ByVal url As String) As String
 
-        If url.ToString = "" Then
+        If url = "" Then
             Return "e0"
         End If
 
@@ -184,10 +181,10 @@ Partial Public Class Config
 
         Dim fichierLu As String = ""
         Try
-            Dim TheTurtlewr As System.Net.WebRequest = System.Net.WebRequest.Create(url)
-            Using TheTurtlewresp As System.Net.WebResponse = TheTurtlewr.GetResponse()
-                Dim lecteur As Object = New System.IO.StreamReader(TheTurtlewresp.GetResponseStream())
-                fichierLu = lecteur.ReadToEnd().ToString
+            Dim requete As System.Net.WebRequest = System.Net.WebRequest.Create(url)
+            Using reponse As System.Net.WebResponse = requete.GetResponse()
+                Dim lecteur As New System.IO.StreamReader(reponse.GetResponseStream())
+                fichierLu = lecteur.ReadToEnd()
                 lecteur.Close()
             End Using
         Catch ex As Exception
@@ -221,7 +218,7 @@ Partial Public Class Config
         Dim Lesdonnees As String() = Decouper_les_teams(donnees)
 
         For i = 1 To Integer.Parse(Lesdonnees(0))
-            ListeDesTeams.Items.Add(String.Copy(Lesdonnees(i)))
+            ListeDesTeams.Items.Add(Lesdonnees(i))
         Next
     End Sub
     Private Sub Importer_donnees(ByVal donnees As String)
@@ -237,7 +234,7 @@ Partial Public Class Config
         My.Settings.E_touches = Integer.Parse(Lesdonnees(5))
         My.Settings.E_uptime = Integer.Parse(Lesdonnees(6))
         My.Settings.E_usetime = Integer.Parse(Lesdonnees(7))
-        My.Settings.Equipe = String.Copy(Lesdonnees(8))
+        My.Settings.Equipe = Lesdonnees(8)
 
         TheTurtleLoader.TotalDistance_EVER = My.Settings.E_distance
         TheTurtleLoader.TotalTouches_EVER = My.Settings.E_touches
@@ -258,10 +255,10 @@ Partial Public Class Config
         Bouton_enregistrer_login.Refresh()
         Try
 
-            Dim login As String = Pseudonyme_valeur.Text.ToString
-            Dim Pwd As String = Cryptage.CrypterCle(MotDePasse_valeur.Text.ToString)
+            Dim login As String = Pseudonyme_valeur.Text
+            Dim Pwd As String = Cryptage.CrypterCle(MotDePasse_valeur.Text)
 
-            If TheTurtleLoader.Recupere_nouvelle_cle(login, MotDePasse_valeur.Text.ToString) Then
+            If TheTurtleLoader.Recupere_nouvelle_cle(login, MotDePasse_valeur.Text) Then
                 My.Settings.Login = login
                 My.Settings.Pwd = Pwd
 
@@ -313,8 +310,7 @@ Partial Public Class Config
     Private Sub ChangerTeam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangerTeam.Click
         Dim adr As String
         Dim req As System.Net.WebRequest
-        Dim resp As System.Net.WebResponse
-        Dim lecteur As Object
+        Dim lecteur As System.IO.StreamReader
         Dim reponse As String = ""
         ListeDesTeams.Enabled = False
         If MsgBox("Voulez-vous vraiment changer d'équipe?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Question") = MsgBoxResult.Yes Then
@@ -325,8 +321,7 @@ Partial Public Class Config
                 adr = "http://stats.example/ChangementEquipe.php?" & "Pseudo=" & Uri.EscapeDataString(My.Settings.Login) & "&" & "Equipe=" & Uri.EscapeDataString(TmpString(0))
                 Try
                     req = System.Net.WebRequest.Create(adr)
-                    resp = req.GetResponse()
-                    Using resp
+                    Using resp As System.Net.WebResponse = req.GetResponse()
                         lecteur = New System.IO.StreamReader(resp.GetResponseStream())
                         reponse = lecteur.ReadToEnd()
                         lecteur.Close()
@@ -349,8 +344,7 @@ Partial Public Class Config
 
         Try
             If My.Computer.FileSystem.FileExists(My.Settings.LOGS_chemin & "\" & My.Settings.LOGS_nomfichier) Then
-                Dim contenuFichier As String = ""
-                contenuFichier = My.Computer.FileSystem.ReadAllText(My.Settings.LOGS_chemin & "\" & My.Settings.LOGS_nomfichier, Encodage)
+                Dim contenuFichier As String = My.Computer.FileSystem.ReadAllText(My.Settings.LOGS_chemin & "\" & My.Settings.LOGS_nomfichier, Encodage)
 
                 Dim lines As String() = contenuFichier.Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
                 Dim Startrow As Integer
@@ -375,9 +369,7 @@ Partial Public Class Config
 
     Private Sub MAJtailleLogs()
         If My.Computer.FileSystem.FileExists(My.Settings.LOGS_chemin & "\" & My.Settings.LOGS_nomfichier) Then
-            Dim tailleFichier As Double = 0
-            tailleFichier = My.Computer.FileSystem.GetFileInfo(My.Settings.LOGS_chemin & "\" & My.Settings.LOGS_nomfichier).Length
-            Taille_des_logs_valeur.Text = GetSizeName(CLng(tailleFichier))
+            Taille_des_logs_valeur.Text = GetSizeName(My.Computer.FileSystem.GetFileInfo(My.Settings.LOGS_chemin & "\" & My.Settings.LOGS_nomfichier).Length)
         End If
     End Sub
 
