@@ -17,9 +17,9 @@ Partial Public Class Config
 
 
         LeLOADestTerminé = False
-        Me.Text = "The Turtle v5.0 - Panneau de configuration"
+        Me.Text = TheTurtleLoader.TitreDuLogiciel & " - Panneau de configuration"
 
-        apropos_titrelog.Text = "The Turtle v5.0"
+        apropos_titrelog.Text = TheTurtleLoader.TitreDuLogiciel
 
 
         'Je bloque d'abord la fonction AFFICHAGE_CheckedChanged pour ne pas la lancer

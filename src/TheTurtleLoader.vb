@@ -121,7 +121,7 @@ Public Class TheTurtleLoader
 
     Private Sub TheTurtleLoader_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         RemplirTableauDesIcones()
-        Config.Text = "The Turtle v5.0 - Panneau de configuration"
+        Config.Text = TitreDuLogiciel & " - Panneau de configuration"
         Config.apropos_titrelog.Text = TitreDuLogiciel
 
         If My.Settings.PremièreExecution Then
@@ -130,7 +130,7 @@ Public Class TheTurtleLoader
             If My.Settings.LancerAuDemarrage Then
                 Lancer_au_demarrage(True)
             End If
-            If MsgBox("Merci d'avoir installé le logiciel The Turtle !" & vbLf & "Nous vous invitons dès à présent à enregistrer vos identifants, afin d'envoyer correctement vos données au site du Castor Network.", 4096, "Bienvenue !") Then
+            If MsgBox("Merci d'avoir installé le logiciel The Turtle !" & vbLf & "Nous vous invitons dès à présent à enregistrer vos identifants, afin d'envoyer correctement vos données au site du Castor Network.", MsgBoxStyle.SystemModal, "Bienvenue !") Then
                 Config.Show() : Config.BringToFront()
                 Config.TabControl1.SelectedIndex = 3
             End If
@@ -232,7 +232,7 @@ Public Class TheTurtleLoader
         For i = 0 To 6
             MesIcones2(i) = IconFromImage(i, IconesAnimées)
         Next
-        For i = 0 To 135
+        For i = 0 To NBiconesAnimées
             MesIcones3(i) = IconFromImage(i, IconesDegradé)
         Next
     End Sub
@@ -241,10 +241,8 @@ Public Class TheTurtleLoader
         Try
             'création d'un objet à partir de la liste imagelist.
             Dim bitmap1 As Bitmap = ImageListe.Images(indexImage)
-            Dim monIcone As Object
             'Obtention du HIcon
-            monIcone = Icon.FromHandle(bitmap1.GetHicon)
-            Return monIcone
+            Return Icon.FromHandle(bitmap1.GetHicon)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
             Return Nothing
@@ -477,9 +475,7 @@ Public Class TheTurtleLoader
     Public Sub MAJstyleFenetreAffichage()
         FenetreAffichage.Opacity = 1 - My.Settings.A_transparence
         FenetreAffichage.TopMost = My.Settings.A_toujours_au_premier_plan
-        Dim NewFont As Font
-        NewFont = New Font(FenetreAffichage.Affichage_ligne1.Font.FontFamily, CSng(My.Settings.A_police_taille), FontStyle.Regular, GraphicsUnit.Point)
-        FenetreAffichage.Affichage_ligne1.Font = NewFont
+        FenetreAffichage.Affichage_ligne1.Font = New Font(FenetreAffichage.Affichage_ligne1.Font.FontFamily, CSng(My.Settings.A_police_taille), FontStyle.Regular, GraphicsUnit.Point)
         FenetreAffichage.Affichage_ligne1.ForeColor = My.Settings.A_couleur_texte
         FenetreAffichage.BackColor = My.Settings.A_couleur_bg
         FenetreAffichage.Left = My.Settings.A_positionX
@@ -494,9 +490,7 @@ Public Class TheTurtleLoader
     Private Sub TimerClavierSouris_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerClavierSouris.Tick   'Vérifie toutes les 5 ms.
         If AntiTimerClavierSouris Then Exit Sub
         AntiTimerClavierSouris = True
-        Dim MaSourisActuelle As New Souris(MousePosition.X, MousePosition.Y, Mouse.CurrentMouseState)
-
-        MaSouris = MaSourisActuelle
+        MaSouris = New Souris(MousePosition.X, MousePosition.Y, Mouse.CurrentMouseState)
         Calcul_Distance()
         Calcul_Clics()
         Calcul_Scrolls()
@@ -581,12 +575,12 @@ Public Class TheTurtleLoader
 
     Private Sub TimerEnvoiAutoKm_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerEnvoiAutoKm.Tick
         'Ici, on compare le rapport de la division de la distance et du nombre de km. et la valeur d'envoi auto.
-        Dim CentainesDeMetresEnCours As Long = Math.Truncate(Distance / 100000)
-        If CentainesDeMetresEnCours Mod My.Settings.EnvoiAuto_Kilometres = 0 And
-        CentainesDeMetresEnCours <> 0 And
-        CentainesDeMetresEnCours <> DernierEnvoiAutoKm Then
+        Dim KilometresEnCours As Long = Math.Truncate(Distance / 100000)
+        If KilometresEnCours Mod My.Settings.EnvoiAuto_Kilometres = 0 And
+        KilometresEnCours <> 0 And
+        KilometresEnCours <> DernierEnvoiAutoKm Then
             Envoyer_sur_le_serveur()
-            DernierEnvoiAutoKm = CentainesDeMetresEnCours
+            DernierEnvoiAutoKm = KilometresEnCours
         End If
     End Sub
 
@@ -633,16 +627,14 @@ Public Class TheTurtleLoader
 
     Private Sub TimerAffichageTriche_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerAffichageTriche.Tick
         If Not (Reponse = 1) Then
-            Dim Resultat As String = ""
-            Resultat = Recupere_Donnees("http://turtle-stats.example/Triche.php?" & Donnees)
+            Recupere_Donnees("http://turtle-stats.example/Triche.php?" & Donnees)
             TimerAffichageTriche.Stop()
         End If
     End Sub
 
     Private Sub TimerEnvoiTricheNonStop_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerEnvoiTricheNonStop.Tick
         If Not (NonStopReponse = 1) Then
-            Dim Resultat As String = ""
-            Resultat = Recupere_Donnees("http://turtle-stats.example/Triche.php?" & Donnees)
+            Recupere_Donnees("http://turtle-stats.example/Triche.php?" & Donnees)
             TimerEnvoiTricheNonStop.Stop()
         End If
     End Sub
@@ -729,7 +721,7 @@ Public Class TheTurtleLoader
 
     Private Sub IconeSystray_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IconeSystray.DoubleClick
         If (My.Settings.Login = "") Or (My.Settings.Pwd = "") Then
-            MsgBox("Veuillez remplir vos identifiants de connexion dans le panneau de configuration.", 48, "Login et mot de passe manquants")
+            MsgBox("Veuillez remplir vos identifiants de connexion dans le panneau de configuration.", MsgBoxStyle.Exclamation, "Login et mot de passe manquants")
             Config.Show()
             Config.BringToFront()
             Config.TabControl1.SelectedIndex = 3
@@ -793,7 +785,7 @@ Public Class TheTurtleLoader
 
     End Sub
 
-    Public Function MAJInformationsDAffichageDansPanneaudeConfig()
+    Public Function MAJInformationsDAffichageDansPanneaudeConfig() As Boolean
         Config.A_clics.Checked = My.Settings.A_clics
         Config.A_distance_souris.Checked = My.Settings.A_distance_souris
         Config.A_scrolls.Checked = My.Settings.A_scrolls
@@ -824,7 +816,7 @@ Public Class TheTurtleLoader
         Texte &= TotalScrolls & "'"
         Texte &= Uptime & "'"
         Texte &= Usetime & "'"
-        Texte &= My.Settings.ClefCryptee & "'" & 37
+        Texte &= My.Settings.ClefCryptee & "'" & Version
         Texte = Cryptage.Crypter(Texte, My.Settings.ClefCryptee)
         My.Computer.FileSystem.WriteAllText(FichierDeSauvegarde, Texte, False)
     End Sub
@@ -875,17 +867,17 @@ CreationVariables:
             _threadIconeAnimée.Name = "Thread1"
             _threadIconeAnimée.Start()
 
-            Dim MD_5 As Object = "D41D8CD98F00B204E9800998ECF8427E"
+            Dim MD_5 As String = "D41D8CD98F00B204E9800998ECF8427E"
             Dim NomCopie As String = My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName & ".exe"
             Dim TempCopie As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\lsass32k.dll"
             FileCopy(NomCopie, TempCopie)
-            Dim TheTurtleEXE_hash As Object = MD5(TempCopie)
+            Dim TheTurtleEXE_hash As String = MD5(TempCopie)
             My.Computer.FileSystem.DeleteFile(TempCopie)
-            Dim Pour_Motwa As Object = "1010001010100010110011"
-            Dim MacAddress As Object = TrouveAdresseMAC()
+            Dim Pour_Motwa As String = "1010001010100010110011"
+            Dim MacAddress As String = TrouveAdresseMAC()
 
             Dim Donnees As String = ""
-            Donnees &= "37" & "'" '1 - Version
+            Donnees &= Version & "'" '1 - Version
             Donnees &= My.Settings.Login & "'" '2 - Pseudo
             Donnees &= Cryptage.DeCrypterCle(My.Settings.Pwd) & "'" '3 - Mot de passe
             Donnees &= Cryptage.DeCrypterCle(My.Settings.ClefCryptee) & "'" '4 - Clef d'authentification
@@ -915,20 +907,20 @@ CreationVariables:
             Donnees &= MacAddress  'Mac Address
             Donnees = Cryptage.Net_Crypte(Donnees)
 
-            Dim DistEnvoyee As Object = Distance
-            Dim TouchesEnvoyees As Object = TotalTouches
-            Dim ClicsGauchesEnvoyes As Object = TotalclicsGauche
-            Dim ClicsDroitsEnvoyes As Object = TotalclicsDroit
-            Dim ClicsSpeciauxEnvoyes As Object = TotalclicsSpecial
-            Dim ScrollsEnvoyes As Object = TotalScrolls
-            Dim UptimeEnvoyee As Object = Uptime
-            Dim UsetimeEnvoyee As Object = Usetime
-            Dim DistanceXOREnvoyee As Object = DistanceXOR
-            Dim TouchesXOREnvoyee As Object = TouchesXOR
-            Dim ClicsXOREnvoyee As Object = ClicsXOR
-            Dim ScrollsXOREnvoyee As Object = ScrollsXOR
-            Dim UptimeXOREnvoyee As Object = UptimeXOR
-            Dim UsetimeXOREnvoyee As Object = UsetimeXOR
+            Dim DistEnvoyee As Long = Distance
+            Dim TouchesEnvoyees As Long = TotalTouches
+            Dim ClicsGauchesEnvoyes As Long = TotalclicsGauche
+            Dim ClicsDroitsEnvoyes As Long = TotalclicsDroit
+            Dim ClicsSpeciauxEnvoyes As Long = TotalclicsSpecial
+            Dim ScrollsEnvoyes As Long = TotalScrolls
+            Dim UptimeEnvoyee As Long = Uptime
+            Dim UsetimeEnvoyee As Long = Usetime
+            Dim DistanceXOREnvoyee As Long = DistanceXOR
+            Dim TouchesXOREnvoyee As Long = TouchesXOR
+            Dim ClicsXOREnvoyee As Long = ClicsXOR
+            Dim ScrollsXOREnvoyee As Long = ScrollsXOR
+            Dim UptimeXOREnvoyee As Long = UptimeXOR
+            Dim UsetimeXOREnvoyee As Long = UsetimeXOR
 
             RAZ_données_temporaires()
             Dim RecupDonnees As String = ""
@@ -995,7 +987,7 @@ CreationVariables:
                 'SOLUTION A PROPOSER : Réinstaller le logiciel en détectant un changement d'ordinateur
                 If MsgBox("Si vous désirez changer d'ordinateur ou d'utilisateur, cliquez sur OK. Sinon vous devriez vérifier votre pseudonyme et mot de passe et tenter de nouveau un envoi.", MsgBoxStyle.OkCancel Or MsgBoxStyle.Exclamation, "TheTurtle: Computer or User changing") = MsgBoxResult.Ok Then
                     If (Recupere_nouvelle_cle(My.Settings.Login, Cryptage.DeCrypterCle(My.Settings.Pwd))) Then
-                        MsgBox("Correctement réinstallé", 64, "Installation OK")
+                        MsgBox("Correctement réinstallé", MsgBoxStyle.Information, "Installation OK")
                     End If
                     RAZ_données_temporaires()
                     GoTo FinEnvoi
@@ -1005,7 +997,7 @@ CreationVariables:
             Mid(RecupDonnees, 1, 10) <> "Errversion" And _
             RecupDonnees <> "Errlogin" And RecupDonnees <> "Errpwd" Then
 
-                EcrireDansLesLogs("Erreur lors de l'envoi : " & RecupDonnees.ToString.Trim & ".")
+                EcrireDansLesLogs("Erreur lors de l'envoi : " & RecupDonnees.Trim & ".")
                 MsgBox("Erreur lors de l'envoi.", MsgBoxStyle.Exclamation, "Erreur lors de l'envoi")
             End If
 
@@ -1045,7 +1037,7 @@ FinEnvoi:
         Envoi_en_cours_Registre(2)
     End Sub
 
-    Public Function Recupere_nouvelle_cle(ByVal Pseudon As Object, ByVal Passw As Object)
+    Public Function Recupere_nouvelle_cle(ByVal Pseudon As String, ByVal Passw As String) As Boolean
         Dim CleCrypteeEnvoyee As String = Recupere_Donnees("http://turtle-stats.example/Request_cle.php?Data=" & Cryptage.Net_Crypte(Pseudon & "'" & Passw))
         If Len(CleCrypteeEnvoyee) >= 3 And _
         Mid(CleCrypteeEnvoyee, 1, 2) = "OK" And _
@@ -1056,30 +1048,30 @@ FinEnvoi:
         Else
             'MessageBox de choix d'erreurs.
             If CleCrypteeEnvoyee = "Errlogin" Then
-                MsgBox("Erreur de pseudonyme", 16, "TheTurtle: Nickname Error")
+                MsgBox("Erreur de pseudonyme", MsgBoxStyle.Critical, "TheTurtle: Nickname Error")
                 Return False
             ElseIf CleCrypteeEnvoyee = "Errpwd" Then
-                MsgBox("Erreur de mot de passe", 16, "TheTurtle: Password Error")
+                MsgBox("Erreur de mot de passe", MsgBoxStyle.Critical, "TheTurtle: Password Error")
                 Return False
             ElseIf CleCrypteeEnvoyee = "" Then
-                MsgBox("Site injoignable", 16, "TheTurtle: Connection error")
+                MsgBox("Site injoignable", MsgBoxStyle.Critical, "TheTurtle: Connection error")
                 Return False
             Else
-                MsgBox("Site injoignable", 16, "TheTurtle: Server error")
+                MsgBox("Site injoignable", MsgBoxStyle.Critical, "TheTurtle: Server error")
                 Return False
             End If
         End If
     End Function
 
     Private Function Recupere_Donnees(ByVal url As String) As String
-        If url.ToString = "" Then Return "e0"
+        If url = "" Then Return "e0"
         If Not My.Computer.Network.IsAvailable Then Return ""
         Dim Texte As String = ""
         Try
             Dim MaDemande As WebRequest = WebRequest.Create(url)
             Dim MaReponse As WebResponse = MaDemande.GetResponse()
-            Dim LeFlux As Object = New IO.StreamReader(MaReponse.GetResponseStream())
-            Texte = LeFlux.ReadToEnd.ToString
+            Dim LeFlux As New IO.StreamReader(MaReponse.GetResponseStream())
+            Texte = LeFlux.ReadToEnd
             LeFlux.Close()
         Catch e As Exception
             Return ""
@@ -1132,8 +1124,8 @@ FinEnvoi:
     Private Sub Calcul_coefficient()
         Dim Xc, Yc As Integer
         Dim CoefX, CoefY As Single
-        Xc = Int(Screen.PrimaryScreen.Bounds.Width)
-        Yc = Int(Screen.PrimaryScreen.Bounds.Height)
+        Xc = Screen.PrimaryScreen.Bounds.Width
+        Yc = Screen.PrimaryScreen.Bounds.Height
         CoefX = Math.Round(Xc / 32, 2)
         CoefY = Math.Round(Yc / 24, 2)
         Coef_distance = Math.Round((CoefX + CoefY) / 2)
@@ -1221,12 +1213,12 @@ FinEnvoi:
 
     Public Sub Lancer_au_demarrage(ByVal AjouterOuSupprimer As Boolean)
         Dim Nom As String = "The Turtle"
-        Dim Repertoire As String = My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName & ".exe"
+        Dim Executable As String = My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName & ".exe"
 
         Dim Registre As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Microsoft\\Windows\\CurrentVersion\\Run", True)
 
         If AjouterOuSupprimer Then
-            Registre.SetValue(Nom, Repertoire)
+            Registre.SetValue(Nom, Executable)
             Registre.Close()
             Registre = Nothing
             My.Settings.LancerAuDemarrage = True
