@@ -110,22 +110,19 @@ Class Souris
         Return False
     End Function
 
-    ''' <summary>
-    ''' The Integer is boxed into an Object, so callers compare or convert it late-bound.
-    ''' </summary>
-    Public ReadOnly Property Px As Object
+    Public ReadOnly Property Px As Integer
         Get
             Return PosX
         End Get
     End Property
 
-    Public ReadOnly Property Py As Object
+    Public ReadOnly Property Py As Integer
         Get
             Return PosY
         End Get
     End Property
 
-    Public ReadOnly Property Pscroll As Object
+    Public ReadOnly Property Pscroll As Integer
         Get
             Return PosScroll
         End Get
