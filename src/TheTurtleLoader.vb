@@ -86,9 +86,9 @@ Public Class TheTurtleLoader
     Dim TouchesPresseesJusteAvant As Integer = 0
     Dim TouchesPresseesJusteMaintenant As Integer = 0
     Dim IconeAniméeBool As Boolean
-    Dim MesIcones1(5) As Icon
-    Dim MesIcones2(7) As Icon
-    Dim MesIcones3(136) As Icon
+    Dim MesIconesPourSystray(5) As Icon
+    Dim MesIconesAnimées(7) As Icon
+    Dim MesIconesDegradé(136) As Icon
     Public Deja_EnvoiAuto_Heures As Boolean = False
     Dim IndexIconeAAfficher As Integer = 0
     Dim NBiconesAnimées As Integer = 135
@@ -227,13 +227,13 @@ Public Class TheTurtleLoader
         'Remplir le tableau d'icones n'est pas instantané mais le sera lors de petits affichages demandés
         'par les timers.
         For i = 0 To 4
-            MesIcones1(i) = IconFromImage(i, IconesPourSystray)
+            MesIconesPourSystray(i) = IconFromImage(i, IconesPourSystray)
         Next
         For i = 0 To 6
-            MesIcones2(i) = IconFromImage(i, IconesAnimées)
+            MesIconesAnimées(i) = IconFromImage(i, IconesAnimées)
         Next
         For i = 0 To NBiconesAnimées
-            MesIcones3(i) = IconFromImage(i, IconesDegradé)
+            MesIconesDegradé(i) = IconFromImage(i, IconesDegradé)
         Next
     End Sub
 
@@ -251,11 +251,11 @@ Public Class TheTurtleLoader
 
     Private Function AfficherIcone(ByVal index As Integer, ByVal liste As ImageList) As Icon
         If liste Is IconesPourSystray Then
-            Return MesIcones1(index)
+            Return MesIconesPourSystray(index)
         ElseIf liste Is IconesAnimées Then
-            Return MesIcones2(index)
+            Return MesIconesAnimées(index)
         ElseIf liste Is IconesDegradé Then
-            Return MesIcones3(index)
+            Return MesIconesDegradé(index)
         Else
             Return Nothing
         End If
